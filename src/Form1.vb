@@ -49,10 +49,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox10_10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10_10.TextChanged
-        Dim i, ab As Integer
+        Dim i As Integer
+        Dim ab As Double
 
         ' Val returns 0 for empty text and stops at the first non-digit, so "12a" looks up 12.
-        ab = Val(TextBox10_10.Text)
+        ab = Math.Round(Val(TextBox10_10.Text))
         For i = 1 To 256
             If dbRecord(i).db10 = ab Then
                 TextBox10_2.Text = dbRecord(i).db2

@@ -64,6 +64,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ValueWithNoRecordEmptiesOutputs()
         Assert.Equal({"", ""}, Convert("TextBox10_10", "TextBox10_2", "TextBox10_16", "25", "256"))
+        Assert.Equal({"", ""}, Convert("TextBox10_10", "TextBox10_2", "TextBox10_16", "25", "9e9"))
         Assert.Equal({"", ""}, Convert("TextBox2_2", "TextBox2_10", "TextBox2_16", "0", "0011"))
         Assert.Equal({"", ""}, Convert("TextBox16_16", "TextBox16_10", "TextBox16_2", "F", "ff"))
     End Sub
