@@ -50,12 +50,12 @@ Partial Public Class Form1
 
     Private Sub TextBox10_10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10_10.TextChanged
         Dim i As Integer
-        Dim ab As Double
+        Dim value10 As Double
 
         ' Val returns 0 for empty text and stops at the first non-digit, so "12a" looks up 12.
-        ab = Math.Round(Val(TextBox10_10.Text))
+        value10 = Math.Round(Val(TextBox10_10.Text))
         For i = 1 To 256
-            If dbRecord(i).db10 = ab Then
+            If dbRecord(i).db10 = value10 Then
                 TextBox10_2.Text = dbRecord(i).db2
                 TextBox10_16.Text = dbRecord(i).db16
                 Exit Sub
@@ -67,12 +67,12 @@ Partial Public Class Form1
 
     Private Sub TextBox2_2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2_2.TextChanged
         Dim i As Integer
-        Dim a As String
+        Dim value2 As String
 
-        a = TextBox2_2.Text
+        value2 = TextBox2_2.Text
         For i = 1 To 256
             ' Exact, case-sensitive match, so input must be spelled as in the table.
-            If dbRecord(i).db2 = a Then
+            If dbRecord(i).db2 = value2 Then
                 TextBox2_10.Text = dbRecord(i).db10
                 TextBox2_16.Text = dbRecord(i).db16
                 Exit Sub
@@ -84,12 +84,12 @@ Partial Public Class Form1
 
     Private Sub TextBox16_16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox16_16.TextChanged
         Dim i As Integer
-        Dim a As String
+        Dim value16 As String
 
-        a = TextBox16_16.Text
+        value16 = TextBox16_16.Text
         For i = 1 To 256
             ' Exact, case-sensitive match, so input must be spelled as in the table.
-            If dbRecord(i).db16 = a Then
+            If dbRecord(i).db16 = value16 Then
                 TextBox16_10.Text = dbRecord(i).db10
                 TextBox16_2.Text = dbRecord(i).db2
                 Exit Sub
